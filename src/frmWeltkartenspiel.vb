@@ -1,0 +1,6 @@
+''' <summary>
+''' Nur in mdlVariablen deklariert; noch öffnet und füllt sie nichts.
+''' </summary>
+Public Class frmWeltkartenspiel
+
+End Class
