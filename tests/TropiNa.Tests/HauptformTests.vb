@@ -12,13 +12,14 @@ Public Class HauptformTests
     Public Sub PflanzeWaehlen_BotanischUndDeutschZeigenDieselbePflanze()
         Starten()
         With Hauptform
-            PflanzeWaehlen(.cboPflanzennameBotanisch, 0)
+            ' deutsche und botanische Liste haben verschiedene Reihenfolgen
+            PflanzeWaehlen(.cboPflanzennameDeutsch, 0)
+            PflanzeWaehlen(.cboPflanzennameDeutsch, 1)
             Assert.Equal("Mangifera indica", .cboPflanzennameBotanisch.Text)
-            Assert.Equal("Mango", .cboPflanzennameDeutsch.Text)
             Assert.Equal("Sumachgewächse (Anacardiaceae)", .rtfFamilie.Text)
 
-            PflanzeWaehlen(.cboPflanzennameDeutsch, 0)
-            Assert.Equal("Theobroma cacao", .cboPflanzennameBotanisch.Text)
+            PflanzeWaehlen(.cboPflanzennameBotanisch, 1)
+            Assert.Equal("Kakao", .cboPflanzennameDeutsch.Text)
             Assert.Equal("Malvengewächse (Malvaceae)", .rtfFamilie.Text)
         End With
     End Sub
@@ -76,6 +77,7 @@ Public Class HauptformTests
     Public Sub BildGross_ZeigtBildMitUnterschriftUndSchliesst()
         Starten()
         With Hauptform
+            PflanzeWaehlen(.cboPflanzennameDeutsch, 0)
             PflanzeWaehlen(.cboPflanzennameDeutsch, 1)
             Klicken(.pcbBotanik)
             Assert.True(.panBildGross.Visible)

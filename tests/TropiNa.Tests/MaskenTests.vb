@@ -4,11 +4,16 @@ Public Class MaskenTests
     Public Sub Info_ZeigtVersionUndSchliesstBeimKlickAufsBild()
         Starten()
         Dim strVersion As String = Nothing
+        Dim intOffen As Integer = 0
         Dim Pruefen As EventHandler =
             Sub(s, e)
-                If strVersion Is Nothing AndAlso Info IsNot Nothing AndAlso Info.Visible Then
+                If Info Is Nothing OrElse Not Info.Visible Then Exit Sub
+                intOffen += 1
+                If intOffen = 1 Then
                     strVersion = Info.lblVersion.Text
                     Klicken(Info.picTitel)
+                Else
+                    Info.Close()
                 End If
             End Sub
         AddHandler Application.Idle, Pruefen
@@ -17,7 +22,7 @@ Public Class MaskenTests
 
         Dim v As Version = GetType(frmInfo).Assembly.GetName().Version
         Assert.Equal("Version: " & v.Major & "." & v.Minor & "." & v.Build, strVersion)
-        Assert.False(Info.Visible)
+        Assert.Equal(1, intOffen)
     End Sub
 
     <Fact>
