@@ -10,9 +10,10 @@ Friend Class frmStart
         '
         Dim lngBildschirmbreite As Integer = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
         Dim lngBildschirmhoehe As Integer = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
-        ' The limits sit just under 800x600, so screens a few pixels short still pass; End then
-        ' quits the program without showing any window.
+        ' The limits sit just under 800x600, so screens a few pixels short still pass. The timer
+        ' is stopped first, so only the message shows; End then quits the program.
         If lngBildschirmbreite < 790 Or lngBildschirmhoehe < 590 Then
+            timStart.Enabled = False
             strMeldung = "Für dieses Programm ist leider eine Auflösung von" & vbCr & _
                          "mindestens 800x600 Pixel notwendig!"
             strIcon = vbInformation
