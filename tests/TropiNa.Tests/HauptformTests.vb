@@ -24,6 +24,38 @@ Public Class HauptformTests
         End With
     End Sub
 
+    Private Sub Tippen(ByVal cbo As CboAuto, ByVal strTaste As String)
+        ' wie die Tastatur: Liste im Fokus, Text markiert, KeyDown, KeyPress, dann ersetzt das Zeichen die Markierung
+        cbo.Focus()
+        Warten(Function() cbo.Focused)
+        cbo.SelectAll()
+        Dim Taste As New KeyPressEventArgs(CChar(strTaste))
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cbo, {New KeyEventArgs(Asc(UCase(strTaste)))})
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cbo, {Taste})
+        cbo.SelectedText = Taste.KeyChar
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Tippen_ErgaenztNamenUndZeigtPflanze()
+        Starten()
+        With Hauptform
+            Tippen(.cboPflanzennameDeutsch, "m")
+            Assert.Equal("Mango", .cboPflanzennameDeutsch.Text)
+            Assert.Equal("Mangifera indica", .cboPflanzennameBotanisch.Text)
+            Assert.Equal("Sumachgewächse (Anacardiaceae)", .rtfFamilie.Text)
+
+            Tippen(.cboPflanzennameBotanisch, "t")
+            Assert.Equal("Kakao", .cboPflanzennameDeutsch.Text)
+            Assert.Equal("Malvengewächse (Malvaceae)", .rtfFamilie.Text)
+
+            ' kein Name beginnt mit X: die Pflanze bleibt
+            Tippen(.cboPflanzennameDeutsch, "x")
+            Assert.Equal("Theobroma cacao", .cboPflanzennameBotanisch.Text)
+            Assert.Equal("Malvengewächse (Malvaceae)", .rtfFamilie.Text)
+        End With
+    End Sub
+
     <Fact>
     Public Sub Texte_LandenInIhrenReitern()
         Starten()
