@@ -25,7 +25,8 @@ Public Class HauptformTests
     End Sub
 
     Private Sub Tippen(ByVal cbo As CboAuto, ByVal strTaste As String)
-        ' wie die Tastatur: Liste im Fokus, Text markiert, KeyDown, KeyPress, dann ersetzt das Zeichen die Markierung
+        ' wie die Tastatur: Liste im Fokus, Text markiert, KeyDown, KeyPress,
+        ' dann ersetzt das Zeichen die Markierung
         cbo.Focus()
         Warten(Function() cbo.Focused)
         cbo.SelectAll()
