@@ -31,22 +31,22 @@ Public Class frmZentral
     End Sub
 
     Public Sub NahrungsmittelToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NahrungsmittelToolStripMenuItem.Click
-        If IsNothing(Hauptform) Then Hauptform = New frmHauptform
+        If IsNothing(Hauptform) OrElse Hauptform.IsDisposed Then Hauptform = New frmHauptform
         KindfensterZeigen(Hauptform)
     End Sub
 
     Private Sub LexikonToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LexikonToolStripMenuItem.Click
-        If IsNothing(Lexikon) Then Lexikon = New frmLexikon
+        If IsNothing(Lexikon) OrElse Lexikon.IsDisposed Then Lexikon = New frmLexikon
         KindfensterZeigen(Lexikon)
     End Sub
 
     Private Sub WeltkarteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WeltkarteToolStripMenuItem.Click
-        If IsNothing(Weltkarte) Then Weltkarte = New frmWeltkarte
+        If IsNothing(Weltkarte) OrElse Weltkarte.IsDisposed Then Weltkarte = New frmWeltkarte
         KindfensterZeigen(Weltkarte)
     End Sub
 
     Private Sub MemoryToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MemoryToolStripMenuItem.Click
-        If IsNothing(Memory) Then Memory = New frmMemory
+        If IsNothing(Memory) OrElse Memory.IsDisposed Then Memory = New frmMemory
         KindfensterZeigen(Memory)
     End Sub
 

@@ -21,4 +21,16 @@ Public Class StartTests
         Assert.Equal(FormWindowState.Normal, intHauptformStatus)
     End Sub
 
+    <Fact>
+    Public Sub Menue_OeffnetGeschlosseneMaskeNeu()
+        Starten()
+        Zentral.LexikonToolStripMenuItem.PerformClick()
+        Dim Alt As frmLexikon = Lexikon
+        Alt.Close()
+        Zentral.LexikonToolStripMenuItem.PerformClick()
+        Assert.NotSame(Alt, Lexikon)
+        Assert.True(Lexikon.Visible)
+        Assert.Equal(3, Lexikon.libBegriffe.Items.Count)
+    End Sub
+
 End Class
