@@ -137,7 +137,8 @@ Public Class clsRTFmitTags
         Do While (strTagText.IndexOf(strStartTag, intIndex) > -1)
             ' Find the start tag
             intIndex = strTagText.IndexOf(strStartTag, intIndex)
-            ' Find the stop tag
+            ' Find the stop tag. A start tag without one after it stays in the text.
+            If strTagText.IndexOf(strStoptag, intIndex) = -1 Then Exit Do
             intDifferenz = (strTagText.IndexOf(strStoptag, intIndex) - intIndex) - strStartTag.Length
 
             ' intDifferenz is the length of the enclosed text. In "a<b>xy</b>" the start tag

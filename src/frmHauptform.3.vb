@@ -245,6 +245,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ' Sized to intRecNumber + 1 elements with slot 0 left unused, so entries match the 1-based
@@ -300,6 +301,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ReDim BilderÖkophysiologie(intRecNumber)
@@ -340,6 +342,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ReDim BilderAnbau(intRecNumber)
@@ -380,6 +383,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ReDim BilderPflanzenschutz(intRecNumber)
@@ -420,6 +424,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ReDim BilderErnte(intRecNumber)
@@ -460,6 +465,7 @@ Partial Public Class frmHauptform
 
         dtaBilder = New DataTable("Bilder")
         msdDA01.Fill(dtaBilder)
+        SQLcmd.Dispose()
         intRecNumber = dtaBilder.Rows.Count
 
         ReDim BilderVerarbeitung(intRecNumber)

@@ -244,8 +244,9 @@ Public Class frmMemory
         Dim RaumKennz As PictureBoxIndex = CType(eventSender, PictureBoxIndex)
         RNr = RaumKennz.Index
 
-        ' In state 1 the pictures are still showing face up, so clicks are ignored.
-        If ProgStand = 1 Then Exit Sub
+        ' In state 1 the pictures are still showing face up, and before the first deal no tile
+        ' holds a picture (Versteck 0), so clicks are ignored.
+        If ProgStand = 1 Or Versteck(RNr) = 0 Then Exit Sub
         Rjetzt = CInt(RNr)
 
         ' Clicks on tiles that are already open are counted too.

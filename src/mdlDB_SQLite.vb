@@ -73,6 +73,8 @@ Module mdlDB_SQLite
         If dr.Read Then
             func_sql_one_res = dr.Item(0)
         End If
+        dr.Close()
+        SQLCommand.Dispose()
     End Function
     '
     'SQLite Cmd ausführen
@@ -93,6 +95,8 @@ Module mdlDB_SQLite
             feld(Dimension) = dr.Item(0)
             Dimension = Dimension + 1
         End While
+        dr.Close()
+        SQLCommand.Dispose()
         Return feld
     End Function
 

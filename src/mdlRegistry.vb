@@ -69,6 +69,8 @@ Module mdlRegistry
             'Hier wird es Praktisch in die Registry gesichert.
             'Die Eintragung geschieht im HKEY_Current_User Hive.
             regkey.SetValue(sValue, iData)
+            regkey.Close()
+            regKTest.Close()
         Catch ex As Exception
             ' Failures are shown rather than thrown, so RegSchreiben runs on and can show up to
             ' five boxes in one call.
@@ -100,6 +102,8 @@ Module mdlRegistry
             'Hier wird es Praktisch in die Registry gesichert.
             'Die Eintragung geschieht im HKEY_Current_User Hive.
             regkey.SetValue(sValue, iData, Microsoft.Win32.RegistryValueKind.Unknown)
+            regkey.Close()
+            regKTest.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -128,7 +132,8 @@ Module mdlRegistry
         'Ist der Key vorhanden, so wird der entsprechende Wert zurückgegeben, 
         'ansonsten wird ein alternativer Wert gesetzt
         If Not regkey Is Nothing Then
-            Return CStr(regkey.GetValue(sValue, Alternative))
+            Registry_Lesen = CStr(regkey.GetValue(sValue, Alternative))
+            regkey.Close()
         Else
             Return (Alternative)
         End If
@@ -160,17 +165,18 @@ Module mdlRegistry
         Try
             Select Case hKey
                 Case "CURRENT_USER"
-                    regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sPath, False)
+                    regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sPath, True)
                 Case "LOCAL_MACHINE"
-                    regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(sPath, False)
+                    regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(sPath, True)
                 Case Else
-                    regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sPath, False)
+                    regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(sPath, True)
             End Select
             'Wert löschen, falls Zweig vorhanden
             If Not regkey Is Nothing Then
                 ' Any exception here, including a value that does not exist, is caught and
                 ' ignored.
                 regkey.DeleteValue(sValue)
+                regkey.Close()
             End If
         Catch ex As Exception
         End Try

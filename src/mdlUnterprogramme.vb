@@ -13,12 +13,21 @@ Module mdlUnterprogramme
         ' A missing file clears the picture box.
         If FileExists(strDatei) Then
             strm = New FileStream(strDatei, FileMode.Open, FileAccess.Read)
-            bigBMP = New Bitmap(strm)
-            strm.Close()
+            ' A Bitmap needs its stream as long as it lives, so a copy is kept and the stream
+            ' closed, also when the file is no image.
+            Try
+                Using bmpDatei As New Bitmap(strm)
+                    bigBMP = New Bitmap(bmpDatei)
+                End Using
+            Finally
+                strm.Close()
+            End Try
             ' 0 means the picture box's current size is used as the limit.
             If maxWidth = 0 Then maxWidth = picBox.Width
             If maxHeight = 0 Then maxHeight = picBox.Height
             picBox.Image = AutoSizeImage(bigBMP, maxWidth, maxHeight, bStretch)
+            ' A resized copy leaves the full-size picture unused.
+            If picBox.Image IsNot bigBMP Then bigBMP.Dispose()
         Else
             picBox.Image = Nothing
         End If

@@ -183,7 +183,8 @@ Public Class ucoBilderAuswahl
             ' mid-view. The 91 matches the reachable maximum used in vscBilder_ValueChanged.
             ' Example: centre 900, background 700, strip 1400 gives 91 * 550 / 700 = 71.5, stored
             ' as 72. Pictures near either end give values outside 0 to 91, hence the clamp.
-            intSchrittDiff = 91 * (((intScbVom) - (picHintergrund.Width / 2)) / (picBilderLeiste.Width - picHintergrund.Width))
+            ' A strip that fits into the background is not scrolled, so the value stays 0.
+            If picBilderLeiste.Width > picHintergrund.Width Then intSchrittDiff = 91 * (((intScbVom) - (picHintergrund.Width / 2)) / (picBilderLeiste.Width - picHintergrund.Width))
             Select Case intSchrittDiff
                 Case Is < 0
                     intSchrittDiff = 0
@@ -207,7 +208,7 @@ Public Class ucoBilderAuswahl
             intAusgewaehltesBild = intAusgewaehltesBild - 1
             intScbVom = picPflanzenbild(intAusgewaehltesBild).Left + (picPflanzenbild(intAusgewaehltesBild).Width / 2)
             ' Same centring as in picNaviVor_Click, here for the previous picture.
-            intSchrittDiff = 91 * (((intScbVom) - (picHintergrund.Width / 2)) / (picBilderLeiste.Width - picHintergrund.Width))
+            If picBilderLeiste.Width > picHintergrund.Width Then intSchrittDiff = 91 * (((intScbVom) - (picHintergrund.Width / 2)) / (picBilderLeiste.Width - picHintergrund.Width))
             Select Case intSchrittDiff
                 Case Is < 0
                     intSchrittDiff = 0
@@ -228,6 +229,8 @@ Public Class ucoBilderAuswahl
             For i = 1 To intAnzahlBilder
                 picBilderLeiste.Controls.Remove(picPflanzenbild(i))
                 picBilderLeiste.Controls.Remove(strBildUnterschrift(i))
+                picPflanzenbild(i).Dispose()
+                strBildUnterschrift(i).Dispose()
             Next i
             ReDim picPflanzenbild(0)
             ReDim strBildUnterschrift(0)
@@ -357,6 +360,8 @@ Public Class ucoBilderAuswahl
             strBildUnterschrift(intIndex).Text = "Bild " & CStr(intIndex)
             strBildUnterschrift(intIndex).AutoSize = False
             strBildUnterschrift(intIndex).TextAlign = ContentAlignment.TopCenter
+            ' Placed even without numbering, because the selection frame reaches down to it.
+            strBildUnterschrift(intIndex).Top = intScbHoehe + 10
         Next intIndex
         'die Bilder anordnen
         picPflanzenbild(1).Left = intBilderRahmenAbstand

@@ -103,6 +103,21 @@ Public Class HauptformTests
 
             Klicken(.ubaBotanik.picBilderLeiste.Controls.OfType(Of PictureBoxIndex).First(Function(p) p.Index = 1))
             Assert.Equal("Der Baum", .txtBildbeschreibungBotanik.Text)
+
+            ' passt die Leiste ganz hinein, bleibt sie beim Blättern stehen
+            .ubaBotanik.Width = 800
+            Klicken(.ubaBotanik.picNaviVor)
+            Assert.Equal(2, .ubaBotanik.AusgewaehltesBild)
+            Assert.Equal(0, .ubaBotanik.picBilderLeiste.Left)
+
+            ' ohne Bildnummern liegt keine Rahmenlinie quer über dem Bild
+            .ubaBotanik.BildNummerAn = False
+            PflanzeWaehlen(.cboPflanzennameDeutsch, 0)
+            PflanzeWaehlen(.cboPflanzennameDeutsch, 1)
+            Dim Bild = .ubaBotanik.picBilderLeiste.Controls.OfType(Of PictureBoxIndex).Single(Function(p) p.Index = 1)
+            Assert.DoesNotContain(.ubaBotanik.picBilderLeiste.Controls.OfType(Of PictureBox),
+                                  Function(p) p.Height = 1 And p.Top > Bild.Top And p.Top < Bild.Bottom)
+            .ubaBotanik.BildNummerAn = True
         End With
     End Sub
 

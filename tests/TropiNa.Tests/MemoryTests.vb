@@ -7,6 +7,10 @@ Public Class MemoryTests
         Dim Kacheln = Memory.panBilder.Controls.OfType(Of PictureBoxIndex).OrderBy(Function(p) p.Index).ToList()
         Dim Rueckseite As Color = CType(TropiNa.My.Resources.ResourceManager.GetObject("b0"), Bitmap).GetPixel(0, 0)
 
+        ' vor dem Laden liegt unter keiner Kachel ein Bild: Klicks zählen nicht
+        Kacheln.ForEach(AddressOf Klicken)
+        Assert.Equal("", Memory.lblBemerkungEnde.Text)
+
         ' Bilder laden: 8 Paare auf 16 Kacheln
         Memory.cmdStart.PerformClick()
         Assert.Equal(16, Kacheln.Count)

@@ -16,6 +16,9 @@ Public Class RegelTests
         Assert.Equal(FontStyle.Underline, Schrift(21).Style)
         Assert.Equal({7.0F, 10.0F, 7.0F, 10.0F}, {Schrift(27).Size, Schrift(30).Size, Schrift(33).Size, Schrift(37).Size})
         Assert.Equal(FontStyle.Regular, Schrift(37).Style)
+        ' ein Tag ohne Ende bleibt Text
+        rtf.TagText = "fett <b>ohne Ende"
+        Assert.Equal("fett <b>ohne Ende", rtf.Text)
     End Sub
 
     <Fact>
@@ -41,6 +44,16 @@ Public Class RegelTests
         Assert.Equal("", EinzelAnzeige(0, "Wort", dta))
         Assert.Equal("", EinzelAnzeige(3, "Wort", dta))
         Assert.Equal("", EinzelAnzeige(1, "Fehlt", dta))
+    End Sub
+
+    <Fact>
+    Public Sub SqlAbfragen_LesenUndGebenDieTabelleFrei()
+        Starten()
+        func_sqlite_run_cmd("CREATE TABLE Probe (Wort TEXT); INSERT INTO Probe VALUES ('Kakao'); INSERT INTO Probe VALUES ('Mango');")
+        Assert.Equal("Kakao", func_sql_one_res("SELECT Wort FROM Probe ORDER BY Wort"))
+        Assert.Equal({"Kakao", "Mango"}, func_sql_1d_ary("SELECT Wort FROM Probe ORDER BY Wort"))
+        ' eine offen gebliebene Abfrage sperrt die Tabelle
+        func_sqlite_run_cmd("DROP TABLE Probe")
     End Sub
 
     <Fact>

@@ -19,6 +19,10 @@ Public Class StartTests
         RegLesen()
         Assert.Equal({37, 41, 777, 555}, {intHauptformLeft, intHauptformTop, intHauptformWidth, intHauptformHeight})
         Assert.Equal(FormWindowState.Normal, intHauptformStatus)
+        ' ein gelöschter Wert gilt wieder als nicht gespeichert
+        Registry_EintragLoeschen("CURRENT_USER", "VALLELIN\TropiNa\Position", "Left")
+        RegLesen()
+        Assert.Equal(0, intHauptformLeft)
     End Sub
 
     <Fact>
