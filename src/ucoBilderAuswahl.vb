@@ -11,7 +11,7 @@ Public Class ucoBilderAuswahl
     Private strBildDateiVorschau(0) As String
     Private sngBildVerhaeltnis(0) As Single
     Private picPflanzenbild(0) As PictureBoxIndex
-    Private strBildUnterschrift(0) As LabelIndex
+    Private lblBildUnterschrift(0) As LabelIndex
     Private blnBildNummerAn As Boolean = True
     Private blnRahmenAn As Boolean = True
     ''' <summary>
@@ -157,14 +157,14 @@ Public Class ucoBilderAuswahl
     ''' sender is a PictureBoxIndex, since this handler is attached only to the thumbnails in
     ''' AnzeigenBilder.
     ''' </summary>
-    Private Sub PiBo_Click(sender As Object, e As EventArgs)
+    Private Sub picPflanzenbild_Click(sender As Object, e As EventArgs)
         ' Bild geklickt
         Dim pic As PictureBoxIndex = sender
         intAusgewaehltesBild = pic.Index
         Me.AktuellesBildKennzeichnen()
         RaiseEvent BildClick(pic.Index)
     End Sub
-    Private Sub LabIx_Click(sender As Object, e As EventArgs)
+    Private Sub lblBildUnterschrift_Click(sender As Object, e As EventArgs)
         ' Label geklickt
         Dim lbl As LabelIndex = sender
         intAusgewaehltesBild = lbl.Index
@@ -228,12 +228,12 @@ Public Class ucoBilderAuswahl
             'Entladen
             For i = 1 To intAnzahlBilder
                 picBilderLeiste.Controls.Remove(picPflanzenbild(i))
-                picBilderLeiste.Controls.Remove(strBildUnterschrift(i))
+                picBilderLeiste.Controls.Remove(lblBildUnterschrift(i))
                 picPflanzenbild(i).Dispose()
-                strBildUnterschrift(i).Dispose()
+                lblBildUnterschrift(i).Dispose()
             Next i
             ReDim picPflanzenbild(0)
-            ReDim strBildUnterschrift(0)
+            ReDim lblBildUnterschrift(0)
         Catch ex As Exception
         End Try
     End Sub
@@ -313,7 +313,7 @@ Public Class ucoBilderAuswahl
 
         ' Array klassenweit (für FuB) neu zuweisen
         ReDim picPflanzenbild(intAnzahlBilder)
-        ReDim strBildUnterschrift(intAnzahlBilder)
+        ReDim lblBildUnterschrift(intAnzahlBilder)
         ReDim sngBildVerhaeltnis(intAnzahlBilder)
 
         'Die Bildvorgabewerte mit Platzhaltern belegen
@@ -353,41 +353,41 @@ Public Class ucoBilderAuswahl
                 picPflanzenbild(intIndex).Cursor = Cursors.Hand
                 picPflanzenbild(intIndex).Image = My.Resources.ResourceManager.GetObject("b0")
             End Try
-            strBildUnterschrift(intIndex) = New LabelIndex
-            strBildUnterschrift(intIndex).Index = intIndex
-            strBildUnterschrift(intIndex).BackColor = Color.White
-            strBildUnterschrift(intIndex).Font = font1
-            strBildUnterschrift(intIndex).Text = "Bild " & CStr(intIndex)
-            strBildUnterschrift(intIndex).AutoSize = False
-            strBildUnterschrift(intIndex).TextAlign = ContentAlignment.TopCenter
+            lblBildUnterschrift(intIndex) = New LabelIndex
+            lblBildUnterschrift(intIndex).Index = intIndex
+            lblBildUnterschrift(intIndex).BackColor = Color.White
+            lblBildUnterschrift(intIndex).Font = font1
+            lblBildUnterschrift(intIndex).Text = "Bild " & CStr(intIndex)
+            lblBildUnterschrift(intIndex).AutoSize = False
+            lblBildUnterschrift(intIndex).TextAlign = ContentAlignment.TopCenter
             ' Placed even without numbering, because the selection frame reaches down to it.
-            strBildUnterschrift(intIndex).Top = intScbHoehe + 10
+            lblBildUnterschrift(intIndex).Top = intScbHoehe + 10
         Next intIndex
         'die Bilder anordnen
         picPflanzenbild(1).Left = intBilderRahmenAbstand
         picPflanzenbild(1).Top = 8
         picPflanzenbild(1).Parent = picBilderLeiste
-        AddHandler picPflanzenbild(1).Click, AddressOf PiBo_Click 'eigenDelegate
+        AddHandler picPflanzenbild(1).Click, AddressOf picPflanzenbild_Click 'eigenDelegate
         picPflanzenbild(1).Show()
         For intIndex = 2 To intAnzahlBilder
             picPflanzenbild(intIndex).Left = picPflanzenbild(intIndex - 1).Left + picPflanzenbild(intIndex - 1).Width + 8
             picPflanzenbild(intIndex).Top = 8
             picPflanzenbild(intIndex).Parent = picBilderLeiste
-            AddHandler picPflanzenbild(intIndex).Click, AddressOf PiBo_Click 'eigenDelegate
+            AddHandler picPflanzenbild(intIndex).Click, AddressOf picPflanzenbild_Click 'eigenDelegate
             picPflanzenbild(intIndex).Show()
         Next intIndex
         ' Bildnummerierung anzeigen
         If blnBildNummerAn Then
             For intIndex = 1 To intAnzahlBilder
-                strBildUnterschrift(intIndex).Left = picPflanzenbild(intIndex).Left
-                strBildUnterschrift(intIndex).Width = picPflanzenbild(intIndex).Width
+                lblBildUnterschrift(intIndex).Left = picPflanzenbild(intIndex).Left
+                lblBildUnterschrift(intIndex).Width = picPflanzenbild(intIndex).Width
                 ' Captions sit 10 px below the thumbnails, at 115, since every thumbnail is 105
                 ' high.
-                strBildUnterschrift(intIndex).Top = intScbHoehe + 10
-                strBildUnterschrift(intIndex).Parent = picBilderLeiste
-                picBilderLeiste.Controls.Add(strBildUnterschrift(intIndex))
-                AddHandler strBildUnterschrift(intIndex).Click, AddressOf LabIx_Click  'eigenDelegate
-                strBildUnterschrift(intIndex).Show()
+                lblBildUnterschrift(intIndex).Top = intScbHoehe + 10
+                lblBildUnterschrift(intIndex).Parent = picBilderLeiste
+                picBilderLeiste.Controls.Add(lblBildUnterschrift(intIndex))
+                AddHandler lblBildUnterschrift(intIndex).Click, AddressOf lblBildUnterschrift_Click  'eigenDelegate
+                lblBildUnterschrift(intIndex).Show()
             Next intIndex
         End If
         ' zuletzt noch die Länge der Bilderleiste festlegen
@@ -446,17 +446,17 @@ Public Class ucoBilderAuswahl
         Else
             picBilderRahmenLinks.Top = picPflanzenbild(intAusgewaehltesBild).Top - intBilderRahmenAbstand
             picBilderRahmenLinks.Left = picPflanzenbild(intAusgewaehltesBild).Left - intBilderRahmenAbstand
-            picBilderRahmenLinks.Height = (strBildUnterschrift(intAusgewaehltesBild).Top + strBildUnterschrift(intAusgewaehltesBild).Height) - picPflanzenbild(intAusgewaehltesBild).Top + (2 * intBilderRahmenAbstand)
+            picBilderRahmenLinks.Height = (lblBildUnterschrift(intAusgewaehltesBild).Top + lblBildUnterschrift(intAusgewaehltesBild).Height) - picPflanzenbild(intAusgewaehltesBild).Top + (2 * intBilderRahmenAbstand)
 
             picBilderRahmenRechts.Top = picPflanzenbild(intAusgewaehltesBild).Top - intBilderRahmenAbstand
             picBilderRahmenRechts.Left = picPflanzenbild(intAusgewaehltesBild).Left + picPflanzenbild(intAusgewaehltesBild).Width + intBilderRahmenAbstand
-            picBilderRahmenRechts.Height = (strBildUnterschrift(intAusgewaehltesBild).Top + strBildUnterschrift(intAusgewaehltesBild).Height) - picPflanzenbild(intAusgewaehltesBild).Top + (2 * intBilderRahmenAbstand)
+            picBilderRahmenRechts.Height = (lblBildUnterschrift(intAusgewaehltesBild).Top + lblBildUnterschrift(intAusgewaehltesBild).Height) - picPflanzenbild(intAusgewaehltesBild).Top + (2 * intBilderRahmenAbstand)
 
             picBilderRahmenOben.Top = picPflanzenbild(intAusgewaehltesBild).Top - intBilderRahmenAbstand
             picBilderRahmenOben.Left = picPflanzenbild(intAusgewaehltesBild).Left - intBilderRahmenAbstand
             picBilderRahmenOben.Width = picPflanzenbild(intAusgewaehltesBild).Width + (2 * intBilderRahmenAbstand)
 
-            picBilderRahmenUnten.Top = strBildUnterschrift(intAusgewaehltesBild).Top + strBildUnterschrift(intAusgewaehltesBild).Height - 7
+            picBilderRahmenUnten.Top = lblBildUnterschrift(intAusgewaehltesBild).Top + lblBildUnterschrift(intAusgewaehltesBild).Height - 7
             picBilderRahmenUnten.Left = picPflanzenbild(intAusgewaehltesBild).Left - intBilderRahmenAbstand
             picBilderRahmenUnten.Width = picPflanzenbild(intAusgewaehltesBild).Width + (2 * intBilderRahmenAbstand)
 
