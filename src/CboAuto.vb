@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Drop-down that completes typed text with the first list entry starting with it and raises
-''' Echter_SelectedIndecChanged with a one-based index.
+''' Echter_SelectedIndexChanged with a one-based index.
 ''' </summary>
 Public Class CboAuto
 
@@ -18,7 +18,7 @@ Public Class CboAuto
 
 
     ''' <summary>intIndex enthält den neuen index der angeklickten Gruppe und blnEchterKlick besagt ob durch diesen Klick eine Aktion eingeleitet wurde durch Eingabe oder ob der klick durch das Aufbauen des Datasets erfolgte</summary>
-    Public Event Echter_SelectedIndecChanged(intIndex As Integer, blnEchterKlick As Boolean)
+    Public Event Echter_SelectedIndexChanged(intIndex As Integer, blnEchterKlick As Boolean)
 
 
     Private Sub CBO_TextChanged()
@@ -39,7 +39,7 @@ Public Class CboAuto
                 blnNoChange = True
                 Me.Text = Me.Items(I).ToString
                 blnNoChange = False
-                RaiseEvent Echter_SelectedIndecChanged(Me.SelectedIndex + 1, False)
+                RaiseEvent Echter_SelectedIndexChanged(Me.SelectedIndex + 1, False)
                 Me.SelectionStart = intStart
                 ' Typed "Ro" into "Rose" selects "se", so the next keystroke replaces the
                 ' suggestion.
@@ -75,7 +75,7 @@ Public Class CboAuto
 
     Private Sub CboAuto_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Me.SelectedIndexChanged
         If Me.Focused And blnNoChange = False Then
-            RaiseEvent Echter_SelectedIndecChanged(Me.SelectedIndex + 1, True)
+            RaiseEvent Echter_SelectedIndexChanged(Me.SelectedIndex + 1, True)
         End If
     End Sub
 

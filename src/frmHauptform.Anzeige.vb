@@ -564,7 +564,7 @@ Partial Public Class frmHauptform
         ResizeReiter()
     End Sub
 
-    Private Sub cboPflanzennameDeutsch_Echter_SelectedIndecChanged(intIndex As Integer, blnEchterKlick As Boolean) Handles cboPflanzennameDeutsch.Echter_SelectedIndecChanged
+    Private Sub cboPflanzennameDeutsch_Echter_SelectedIndexChanged(intIndex As Integer, blnEchterKlick As Boolean) Handles cboPflanzennameDeutsch.Echter_SelectedIndexChanged
         Dim Item As MyCboItem = CType(cboPflanzennameDeutsch.SelectedItem, MyCboItem)
 
         ' Acts only while the German combo has focus. SelectedIndex changes made from code while

@@ -4,7 +4,7 @@ Imports TropiNa.mdlVariablen
 Partial Public Class frmHauptform
     Inherits System.Windows.Forms.Form
 
-    Private Sub cboPflanzennameBotanisch_Echter_SelectedIndecChanged(ByVal intIndex As Integer, ByVal blnEchterKlick As Boolean) Handles cboPflanzennameBotanisch.Echter_SelectedIndecChanged
+    Private Sub cboPflanzennameBotanisch_Echter_SelectedIndexChanged(ByVal intIndex As Integer, ByVal blnEchterKlick As Boolean) Handles cboPflanzennameBotanisch.Echter_SelectedIndexChanged
 
         Dim cbo As MyCboItem = cboPflanzennameBotanisch.SelectedItem
 
