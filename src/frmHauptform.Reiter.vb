@@ -6,13 +6,13 @@ Partial Public Class frmHauptform
 
     Private Sub cboPflanzennameBotanisch_Echter_SelectedIndexChanged(ByVal intIndex As Integer, ByVal blnEchterKlick As Boolean) Handles cboPflanzennameBotanisch.Echter_SelectedIndexChanged
 
-        Dim cbo As MyCboItem = cboPflanzennameBotanisch.SelectedItem
+        Dim Item As MyCboItem = cboPflanzennameBotanisch.SelectedItem
 
         ' The plant is loaded only while this combo has focus, so index changes made by code, such
         ' as syncing the combos, do not reload the plant a second time.
         If cboPflanzennameBotanisch.Focused Then
             'Hier wählen wir die Pflanze aus und schreiben sie in die anderen dtenfelder...
-            cboPflanzennameDeutsch.SelectedIndex = ZuordnungCBODeutsch.StelleFromID(cbo.ItemIntData)
+            cboPflanzennameDeutsch.SelectedIndex = ZuordnungCBODeutsch.StelleFromID(Item.ItemIntData)
             ' The record number comes from the German combo's index after ZuordnungCBODeutsch has
             ' mapped the ID, so the two combos may list plants in different orders. Index 0
             ' becomes record 1.

@@ -47,10 +47,8 @@ Public Class frmMemory
 
     Private Sub BilderPlatzhalterErstellen()
         Dim Zahl As Integer
-        Dim RZahlQuadratrund As Integer
 
 
-        RZahlQuadratrund = CInt(Math.Sqrt(RZahl))
         ReDim pcbFruechte(RZahl)
 
         For Zahl = 1 To RZahl
@@ -247,7 +245,7 @@ Public Class frmMemory
         ' In state 1 the pictures are still showing face up, and before the first deal no tile
         ' holds a picture (Versteck 0), so clicks are ignored.
         If ProgStand = 1 Or Versteck(RNr) = 0 Then Exit Sub
-        Rjetzt = CInt(RNr)
+        Rjetzt = RNr
 
         ' Clicks on tiles that are already open are counted too.
         KZahl = KZahl + 1

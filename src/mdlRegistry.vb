@@ -5,25 +5,25 @@ Module mdlRegistry
     ''' overwrites the size to restore. Status is written in every state.
     ''' </summary>
     Public Sub RegSchreiben()
-        Dim strServerSuche, strKey, strValue, strData As String
+        Dim strRegistryPfad As String
         Dim StrWindowState As String
         ' CStr of the enum gives its numeric value as text, for example "2" for Maximized, which
         ' RegLesen reads back with CShort.
         StrWindowState = CStr(Zentral.WindowState)
 
-        strServerSuche = "VALLELIN\TropiNa\Pfade"
-        strServerSuche = "VALLELIN\TropiNa\Version"
+        strRegistryPfad = "VALLELIN\TropiNa\Pfade"
+        strRegistryPfad = "VALLELIN\TropiNa\Version"
         ' Only this last assignment is in effect, so all writes below go to the Position key.
-        strServerSuche = "VALLELIN\TropiNa\Position"
+        strRegistryPfad = "VALLELIN\TropiNa\Position"
         If Zentral.WindowState = FormWindowState.Normal Then
-            Registry_Speichern("CURRENT_USER", strServerSuche, "Left", CStr(Zentral.Left))
-            Registry_Speichern("CURRENT_USER", strServerSuche, "Top", CStr(Zentral.Top))
-            Registry_Speichern("CURRENT_USER", strServerSuche, "Width", CStr(Zentral.Width))
-            Registry_Speichern("CURRENT_USER", strServerSuche, "Height", CStr(Zentral.Height))
+            Registry_Speichern("CURRENT_USER", strRegistryPfad, "Left", CStr(Zentral.Left))
+            Registry_Speichern("CURRENT_USER", strRegistryPfad, "Top", CStr(Zentral.Top))
+            Registry_Speichern("CURRENT_USER", strRegistryPfad, "Width", CStr(Zentral.Width))
+            Registry_Speichern("CURRENT_USER", strRegistryPfad, "Height", CStr(Zentral.Height))
         End If
-        Registry_Speichern("CURRENT_USER", strServerSuche, "Status", StrWindowState)
+        Registry_Speichern("CURRENT_USER", strRegistryPfad, "Status", StrWindowState)
 
-        strServerSuche = "VALLELIN\TropiNa\Optionen"
+        strRegistryPfad = "VALLELIN\TropiNa\Optionen"
 
     End Sub
 
@@ -32,15 +32,15 @@ Module mdlRegistry
     ''' Try here, so stored text that is not a number between -32768 and 32767 makes CShort throw.
     ''' </summary>
     Public Sub RegLesen()
-        Dim strServerSuche As String = "VALLELIN\TropiNa\Position"
+        Dim strRegistryPfad As String = "VALLELIN\TropiNa\Position"
 
-        intHauptformLeft = CShort(Registry_Lesen("CURRENT_USER", strServerSuche, "Left", "0"))
-        intHauptformTop = CShort(Registry_Lesen("CURRENT_USER", strServerSuche, "Top", "0"))
-        intHauptformHeight = CShort(Registry_Lesen("CURRENT_USER", strServerSuche, "Height", "500"))
-        intHauptformWidth = CShort(Registry_Lesen("CURRENT_USER", strServerSuche, "Width", "700"))
-        intHauptformStatus = CShort(Registry_Lesen("CURRENT_USER", strServerSuche, "Status", "0"))
+        intHauptformLeft = CShort(Registry_Lesen("CURRENT_USER", strRegistryPfad, "Left", "0"))
+        intHauptformTop = CShort(Registry_Lesen("CURRENT_USER", strRegistryPfad, "Top", "0"))
+        intHauptformHeight = CShort(Registry_Lesen("CURRENT_USER", strRegistryPfad, "Height", "500"))
+        intHauptformWidth = CShort(Registry_Lesen("CURRENT_USER", strRegistryPfad, "Width", "700"))
+        intHauptformStatus = CShort(Registry_Lesen("CURRENT_USER", strRegistryPfad, "Status", "0"))
 
-        strServerSuche = "VALLELIN\TropiNa\Optionen"
+        strRegistryPfad = "VALLELIN\TropiNa\Optionen"
     End Sub
 
     'Diese Funktion benutze ich um Registryeinträge zu erzeugen, bzw. die Sub-Sachen mit Daten zu füllen.

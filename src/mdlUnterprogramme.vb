@@ -121,7 +121,7 @@ Module mdlUnterprogramme
     Public Function Ersetze(ByVal ImString As String, _
                             ByVal alt As String, _
                             ByVal neu As String) As String
-        Dim b, l As Integer
+        Dim b As Integer
         Do
             If InStr(ImString, alt) Then
                 b = InStr(ImString, alt)
